@@ -243,6 +243,7 @@ Module Controller_mod
         ' dataError is cleared first so the message at the end reports only what was set during
         ' this call.
         dataError = 0
+        ClearNumbers(Form1)
         dataPos = GetDataPosition(avrDataString, "05:", 0)
         dataLength = GetDataLength(avrDataString, dataPos)
         Form1.PvMap.Text = avrDataString.Substring(dataPos, dataLength)
@@ -336,6 +337,17 @@ Module Controller_mod
             MsgBox("Data error!", 0, "Error!")
         End If
      End Sub
+
+    ''' <summary>
+    ''' Under Mono a NumericUpDown drops the first Text set after its Value was read, and keeps the
+    ''' old Value behind the new text. An empty Text first makes the value set next count.
+    ''' </summary>
+    Private Sub ClearNumbers(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is NumericUpDown Then child.Text = ""
+            ClearNumbers(child)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Collect data from GUI string

@@ -1,0 +1,12 @@
+Public Class FormAbout
+
+    Private Sub FormAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LabelTitle.Text = My.Application.Info.Title
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+        Me.Close()
+    End Sub
+
+End Class
