@@ -325,13 +325,13 @@ Module Controller_mod
 
         dataPos = GetDataPosition(avrDataString, "0f:", 0)
         dataLength = GetDataLength(avrDataString, dataPos)
-        ' Assigning the text to Checked converts it by Visual Basic rules, so "0" gives False and
-        ' any other number gives True. CollectData writes these flags as "0" or "1".
-        Form1.PvMapSwitch.Checked = avrDataString.Substring(dataPos, dataLength)
+        ' Val reads the text as a number, so "0" gives False and any other number gives True; the
+        ' empty value of a missing key gives False. CollectData writes these flags as "0" or "1".
+        Form1.PvMapSwitch.Checked = Val(avrDataString.Substring(dataPos, dataLength))
 
         dataPos = GetDataPosition(avrDataString, "10:", 0)
         dataLength = GetDataLength(avrDataString, dataPos)
-        Form1.PowerUpTest.Checked = avrDataString.Substring(dataPos, dataLength)
+        Form1.PowerUpTest.Checked = Val(avrDataString.Substring(dataPos, dataLength))
 
         If dataError = 1 Then
             MsgBox("Data error!", 0, "Error!")

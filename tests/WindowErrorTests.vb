@@ -64,7 +64,7 @@ Public Class WindowErrorTests
 
     <Theory>
     <InlineData("01: PPV-RZ3 <device ver>", "01: PPV-RZ <device ver>", "Incompatible data!", "1")>
-    <InlineData("06: 123 <pv close>", "", "Data error!", "123")>
+    <InlineData("0f: 1 <ign sw>", "", "Data error!", "123")>
     Public Sub OpenRefusesAnotherDeviceAndReportsAMissingKey(ByVal line As String, ByVal replacement As String, ByVal message As String, ByVal openPosition As String)
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zee")
         Form.PvClosePosition.Value = 123
