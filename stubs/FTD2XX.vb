@@ -110,7 +110,8 @@ Module FTD2XX
     ''' </summary>
     Public Function FT_Write(ByVal ftHandle As Integer, ByVal lpBuffer As String, ByVal dwBytesToWrite As UInt32, ByRef lpdwBytesWritten As UInt32) As FT_STATUS
         lpdwBytesWritten = 0
-        If Check(ftHandle) <> FT_STATUS.FT_OK Then Return Check(ftHandle)
+        Dim status As FT_STATUS = Check(ftHandle)
+        If status <> FT_STATUS.FT_OK Then Return status
         For Each c As Char In lpBuffer.Substring(0, dwBytesToWrite)
             If UnitAttached() And rtsHigh And baudRate = UnitBaudRate Then UnitReceive(AscW(c) And 255)
             lpdwBytesWritten += 1
@@ -123,7 +124,8 @@ Module FTD2XX
     ''' </summary>
     Public Function FT_Read(ByVal ftHandle As Integer, ByVal lpBuffer() As Byte, ByVal dwBytesToRead As UInt32, ByRef lpdwBytesReturned As UInt32) As FT_STATUS
         lpdwBytesReturned = 0
-        If Check(ftHandle) <> FT_STATUS.FT_OK Then Return Check(ftHandle)
+        Dim status As FT_STATUS = Check(ftHandle)
+        If status <> FT_STATUS.FT_OK Then Return status
         If rxQueue.Count < dwBytesToRead Then Threading.Thread.Sleep(readTimeout)
         Do While lpdwBytesReturned < dwBytesToRead And rxQueue.Count > 0
             lpBuffer(lpdwBytesReturned) = rxQueue.Dequeue()
