@@ -243,7 +243,6 @@ Module Controller_mod
         ' dataError is cleared first so the message at the end reports only what was set during
         ' this call.
         dataError = 0
-        ClearNumbers(Form1)
         dataPos = GetDataPosition(avrDataString, "05:", 0)
         dataLength = GetDataLength(avrDataString, dataPos)
         Form1.PvMap.Text = avrDataString.Substring(dataPos, dataLength)
@@ -322,6 +321,7 @@ Module Controller_mod
             If cnt1 = 0 Then Form1.NrPvPoints1.Text = avrDataString.Substring(dataPos, dataLength)
             If cnt1 = 1 Then Form1.NrPvPoints2.Text = avrDataString.Substring(dataPos, dataLength)
         Next
+        TakeShownNumbers(Form1)
 
         dataPos = GetDataPosition(avrDataString, "0f:", 0)
         dataLength = GetDataLength(avrDataString, dataPos)
@@ -339,13 +339,19 @@ Module Controller_mod
      End Sub
 
     ''' <summary>
-    ''' Under Mono a NumericUpDown drops the first Text set after its Value was read, and keeps the
-    ''' old Value behind the new text. An empty Text first makes the value set next count.
+    ''' Under Mono a NumericUpDown that has set its own text again, and left it as it was, drops the
+    ''' next single change of its text (a Text set here or one key typed): the new number is shown
+    ''' while the old Value stays behind it. Setting the text empty and back makes each number field
+    ''' in parent, or parent itself, take the number that it shows.
     ''' </summary>
-    Private Sub ClearNumbers(ByVal parent As Control)
+    Public Sub TakeShownNumbers(ByVal parent As Control)
+        If TypeOf parent Is NumericUpDown Then
+            Dim shown As String = parent.Text
+            parent.Text = ""
+            parent.Text = shown
+        End If
         For Each child As Control In parent.Controls
-            If TypeOf child Is NumericUpDown Then child.Text = ""
-            ClearNumbers(child)
+            TakeShownNumbers(child)
         Next
     End Sub
 
@@ -356,6 +362,7 @@ Module Controller_mod
 
         Dim s1, s2, s3, s4, s5, s6, s7, s8 As String
 
+        TakeShownNumbers(Form1)
         ' The keys "04:" to "10:" must stay as written, because ConvertAvrStringToEepData and
         ' ShowDataString find every value by them.
         avrDataString = "00: " & vbCrLf

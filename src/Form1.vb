@@ -622,6 +622,13 @@ ft232NotConnected:
         End If
     End Sub
 
+    ''' <summary>
+    ''' A number typed into Nr. of Points is taken when the field is left, which enables its points.
+    ''' </summary>
+    Private Sub NrPvPoints_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NrPvPoints1.Leave, NrPvPoints2.Leave
+        Call TakeShownNumbers(sender)
+    End Sub
+
     Private Sub ButtonTestPvClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         FormPvClose.Show()
     End Sub

@@ -71,6 +71,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ProgramAndSaveAsSendTheNumbersTypedAsOneKey()
+        Raise(Form, "Timer1_Tick")
+        Form.PvMap.Controls.OfType(Of TextBox)().Single().Text = "1"
+        Form.PulsesPerRev.Controls.OfType(Of TextBox)().Single().Text = "3"
+
+        CollectData()
+        Assert.Contains("05: 1 ", avrDataString)
+        Assert.Contains("09: 3 ", avrDataString)
+    End Sub
+
+    <Fact>
     Public Sub SaveAsThenOpenShowsTheSavedValues()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zee")
         Form.PvOpenPosition.Value = 777
@@ -102,6 +113,20 @@ Public Class JobTests
         Assert.False(Form.PvRpmPoint4Map1.Enabled Or Form.PvAnglePoint4Map1.Enabled)
         Assert.True(Form.PvRpmPoint7Map2.Enabled And Form.PvAnglePoint7Map2.Enabled)
         Assert.False(Form.PvRpmPoint8Map2.Enabled Or Form.PvAnglePoint8Map2.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub NumberOfPointsTypedAsOneKeyEnablesItsPointsWhenLeft()
+        Raise(Form, "Timer1_Tick")
+        Dim typed = Form.NrPvPoints1.Controls.OfType(Of TextBox)().Single()
+
+        For Each points In {3, 6, 4}
+            Form.ActiveControl = Form.NrPvPoints1
+            typed.Text = points.ToString()
+            Form.ActiveControl = Form.PvMap
+            Assert.True(Form.PvRpmPoint3Map1.Enabled And Form.PvAnglePoint3Map1.Enabled)
+            Assert.Equal({points >= 4, points >= 5, points >= 6, points >= 7}, {Form.PvRpmPoint4Map1.Enabled, Form.PvRpmPoint5Map1.Enabled, Form.PvAnglePoint6Map1.Enabled, Form.PvAnglePoint7Map1.Enabled})
+        Next
     End Sub
 
     <Fact>
