@@ -39,8 +39,11 @@ Public Class Form1
             strFilename = SaveFileDialog1.FileName
             ' False means an existing file is overwritten rather than appended to.
             SWfile = New System.IO.StreamWriter(strFilename, False)
-            SWfile.Write(avrDataString)
-            SWfile.Close()
+            Try
+                SWfile.Write(avrDataString)
+            Finally
+                SWfile.Close()
+            End Try
         End If
     End Sub
 
