@@ -61,8 +61,7 @@ Module Controller_mod
         s6 = ConvertStrToDec(StringIn.Substring(40, 2))
         s7 = ConvertStrToDec(StringIn.Substring(42, 2))
         s8 = ConvertStrToDec(StringIn.Substring(44, 2))
-        ' strOut and StrOut name the same variable because Visual Basic ignores case in names.
-        strOut += "0a: " + s1 + " " + s2 + " " + s3 + " " + _
+        StrOut += "0a: " + s1 + " " + s2 + " " + s3 + " " + _
                   s4 + " " + s5 + " " + s6 + " " + _
                   s7 + " " + s8 + " <pv angle #1>" + vbCrLf
 
@@ -74,7 +73,7 @@ Module Controller_mod
         s6 = ConvertStrToDec(StringIn.Substring(56, 2))
         s7 = ConvertStrToDec(StringIn.Substring(58, 2))
         s8 = ConvertStrToDec(StringIn.Substring(60, 2))
-        strOut += "0b: " + s1 + " " + s2 + " " + s3 + " " + _
+        StrOut += "0b: " + s1 + " " + s2 + " " + s3 + " " + _
                   s4 + " " + s5 + " " + s6 + " " + _
                   s7 + " " + s8 + " <pv angle #2>" + vbCrLf
 
@@ -90,7 +89,7 @@ Module Controller_mod
         s8 = ConvertStrToDec(StringIn.Substring(92, 2))
         ' Each revolution byte is shown in hundreds by appending "00", so a stored 45 reads as
         ' 4500. ConvertAvrStringToEepData divides by 100 to undo this.
-        strOut += "0c: " + s1 + "00 " + s2 + "00 " + s3 + "00 " + _
+        StrOut += "0c: " + s1 + "00 " + s2 + "00 " + s3 + "00 " + _
                   s4 + "00 " + s5 + "00 " + s6 + "00 " + _
                   s7 + "00 " + s8 + "00 <pv rev #1>" + vbCrLf
 
@@ -102,14 +101,14 @@ Module Controller_mod
         s6 = ConvertStrToDec(StringIn.Substring(104, 2))
         s7 = ConvertStrToDec(StringIn.Substring(106, 2))
         s8 = ConvertStrToDec(StringIn.Substring(108, 2))
-        strOut += "0d: " + s1 + "00 " + s2 + "00 " + s3 + "00 " + _
+        StrOut += "0d: " + s1 + "00 " + s2 + "00 " + s3 + "00 " + _
                   s4 + "00 " + s5 + "00 " + s6 + "00 " + _
                   s7 + "00 " + s8 + "00 <pv rev #2>" + vbCrLf
 
 
         s1 = ConvertStrToDec(StringIn.Substring(112, 2))
         s2 = ConvertStrToDec(StringIn.Substring(114, 2))
-        strOut += "0e: " + s1 + " " + s2 + " <nr pv points>" + vbCrLf
+        StrOut += "0e: " + s1 + " " + s2 + " <nr pv points>" + vbCrLf
 
         s1 = ConvertStrToDec(StringIn.Substring(116, 2))
         StrOut += "0f: " + s1 + " <pv map sw>" + vbCrLf
